@@ -5,7 +5,6 @@ namespace SB41 {
     using System.Diagnostics;
     using System.Drawing;
     using System.Runtime.CompilerServices;
-    using Microsoft.VisualBasic.CompilerServices;
     using System.Windows.Forms;
     
     
@@ -355,10 +354,10 @@ namespace SB41 {
             this.TextBox2.Text = SB41.My.MyProject.Forms.Form1.TextBox4.Text;
             if ((SB41.My.MyProject.Forms.Form1.RadioButton1.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton6.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.ss1a < 50)) {
                         this.TextBox3.Text = "フォア→フォア→ミドル の戦略があまり使われていません。\r\n次からはフォアからミドルへの戦略を意識し、相手の体勢を崩すことを意識してください。";
@@ -368,23 +367,23 @@ namespace SB41 {
                     }
                     if ((SB41.My.MyProject.Forms.Form1.ss2a < 50)) {
                         this.TextBox4.Text = (("フォア→バック→バック→フォア→ミドル の戦略があまり使われていません。\r\n次からはフォアからミドル" +
-                            "への戦略を意識しましょう。\r\n最後にミドルへ打ち得点した回数　" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.ss3)) 
-                            + ("回(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.ss3a) 
+                            "への戦略を意識しましょう。\r\n最後にミドルへ打ち得点した回数　" + SB41.My.MyProject.Forms.Form1.ss3) 
+                            + ("回(全体の" + SB41.My.MyProject.Forms.Form1.ss3a 
                             + "％)"));
                     }
                     else {
-                        this.TextBox4.Text = (("フォア→バック→バック→フォア→ミドル の戦略をよく使えています。\r\n最後にミドルへ打ち得点した回数　" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.ss3)) 
-                            + ("回(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.ss3a) 
+                        this.TextBox4.Text = (("フォア→バック→バック→フォア→ミドル の戦略をよく使えています。\r\n最後にミドルへ打ち得点した回数　" + SB41.My.MyProject.Forms.Form1.ss3) 
+                            + ("回(全体の" + SB41.My.MyProject.Forms.Form1.ss3a 
                             + "％)"));
                     }
                 }
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton1.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton7.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.sp1a < 50)) {
                         this.TextBox3.Text = "バックへメインで打つ→フォア の戦略があまり使われていません。\r\n次からはテンポを狂わすボールを送り" +
@@ -397,10 +396,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton1.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton8.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.sd1a < 50)) {
                         this.TextBox3.Text = "バック対バックのラリー→フォアに大きく動かしバック の戦略があまり使われていません。\r\nペンの弱点はやは" +
@@ -413,10 +412,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton1.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton9.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.sc1a < 50)) {
                         this.TextBox3.Text = "前後に揺さぶり、前に寄せた後両ハンド の戦略があまり使われていません。\r\n前後に揺さぶることを基本" +
@@ -430,10 +429,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton2.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton6.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.ds1a < 50)) {
                         this.TextBox3.Text = "ミドルから空いたコースに大きく振る の戦略があまり使われていません。\r\nシェーク最大の弱点であるミド" +
@@ -455,10 +454,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton2.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton7.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.dd1a < 50)) {
                         this.TextBox3.Text = "少しでも早いタイミングで攻める の戦略があまり使われていません。\r\nいかに先手を取るか、いかに自" +
@@ -471,10 +470,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton2.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton9.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.dc1a < 50)) {
                         this.TextBox3.Text = "ワンコースにドライブで粘り、最後のミドルもしくは逆コースに打つ の戦略があまり使われていません。\r\n" +
@@ -494,10 +493,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton3.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton6.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.ps1a < 50)) {
                         this.TextBox3.Text = "相手を前に寄せる→ミドルからフォアを攻める の戦略があまり使われていません。\r\n角度打ちは相手が変化" +
@@ -517,10 +516,10 @@ namespace SB41 {
             }
             if ((SB41.My.MyProject.Forms.Form1.RadioButton3.Checked == true)) {
                 if ((SB41.My.MyProject.Forms.Form1.RadioButton7.Checked == true)) {
-                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.san)) 
-                                    + ("回成功し、(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa1)))) 
-                                    + ("％)\r\nフォア前バック奥が" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.fo)))) 
-                                    + ("回成功しました。(全体の" + Conversions.ToString(SB41.My.MyProject.Forms.Form1.pa2)))) 
+                    this.TextBox7.Text = ((((((((("あなたは3球目攻撃が、" + SB41.My.MyProject.Forms.Form1.san) 
+                                    + ("回成功し、(全体の" + SB41.My.MyProject.Forms.Form1.pa1))) 
+                                    + ("％)\r\nフォア前バック奥が" + SB41.My.MyProject.Forms.Form1.fo))) 
+                                    + ("回成功しました。(全体の" + SB41.My.MyProject.Forms.Form1.pa2))) 
                                     + "％)"));
                     if ((SB41.My.MyProject.Forms.Form1.pd1a < 50)) {
                         this.TextBox3.Text = "フォアに大きく振ってからバックサイドをつぶす 戦略があまり使われていません。\r\nフォアをバックのス" +
