@@ -4,7 +4,6 @@ namespace SB41 {
     using System.ComponentModel;
     using System.Diagnostics;
     using System.Drawing;
-    using System.Runtime.CompilerServices;
     using System.Windows.Forms;
     
     
@@ -57,10 +56,8 @@ namespace SB41 {
             lock(__ENCList) {
                 if ((__ENCList.Count == __ENCList.Capacity)) {
                     int count = 0;
-                    int num3 = (__ENCList.Count - 1);
-                    for (int i = 0; (i <= num3); i++) {
-                        WeakReference weakReference = __ENCList[i];
-                        if (weakReference.IsAlive) {
+                    for (int i = 0; i < __ENCList.Count; i++) {
+                        if (__ENCList[i].IsAlive) {
                             if ((i != count)) {
                                 __ENCList[count] = __ENCList[i];
                             }
@@ -70,7 +67,7 @@ namespace SB41 {
                     __ENCList.RemoveRange(count, (__ENCList.Count - count));
                     __ENCList.Capacity = __ENCList.Count;
                 }
-                __ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
+                __ENCList.Add(new WeakReference(value));
             }
         }
         
